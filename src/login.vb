@@ -1,0 +1,30 @@
+Public Class login
+    Dim a As Integer = 0
+
+    Private Sub login_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
+
+        If e.KeyCode = Keys.Enter Then
+            ' After three wrong passwords, a is 3, so the next Enter closes the form without
+            ' checking the text.
+            If a > 2 Then
+                Me.Close()
+            Else
+                If TextBox1.Text = "haliali" Then
+                    Form1.Show()
+                    Me.Close()
+
+                Else
+                    TextBox1.Text = ""
+                    ' Only wrong tries are counted.
+                    a = a + 1
+                End If
+            End If
+
+        End If
+
+    End Sub
+End Class
