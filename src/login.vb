@@ -13,7 +13,8 @@ Public Class login
             If a > 2 Then
                 Me.Close()
             Else
-                If TextBox1.Text = "haliali" Then
+                ' Equals, not =, so that a missing setting (Nothing) never matches an empty box.
+                If TextBox1.Text.Equals(My.Settings.jelszo) Then
                     Form1.Show()
                     Me.Close()
 

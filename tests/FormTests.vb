@@ -1,6 +1,15 @@
 ' The forms share one display and their default instances, so their tests run in one class, one at a time.
 Public Class FormTests
 
+    Private Shared ReadOnly Settings As Configuration.ApplicationSettingsBase = GetType(login).Assembly.GetType("Selveria.My.MySettings").GetProperty("Default").GetValue(Nothing)
+
+    ' Mono's settings provider reads the config beside the entry assembly, which a test domain lacks, so each test
+    ' hands the settings the password that the test domain's config, the shipped App.config, gives.
+    Public Sub New()
+        Dim section As Configuration.ClientSettingsSection = Configuration.ConfigurationManager.GetSection("applicationSettings/Selveria.My.MySettings")
+        Settings("jelszo") = section.Settings.Get("jelszo").Value.ValueXml.InnerText
+    End Sub
+
     ' Raises KeyDown on the box, the way a user's Enter key reaches login's handler.
     Private Shared Sub PressEnter(box As Control)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
@@ -35,10 +44,19 @@ Public Class FormTests
 
     <Fact>
     Public Sub RightPasswordShowsForm1AndClosesLogin()
+        ' The password is the jelszo setting of the config file, not a word in the code; with no setting, an empty box is refused.
+        Settings("jelszo") = "masik"
         Dim window As New login()
         window.Show()
         Dim box = window.Controls("TextBox1")
         box.Text = "haliali"
+        PressEnter(box)
+        Assert.Equal("", box.Text)
+        Settings("jelszo") = Nothing
+        PressEnter(box)
+        Assert.False(window.IsDisposed)
+        Settings("jelszo") = "masik"
+        box.Text = "masik"
         PressEnter(box)
         Assert.True(window.IsDisposed)
         Dim main = OpenForm1()
