@@ -1,5 +1,5 @@
 Public Class login
-    Dim a As Integer = 0
+    Dim hibasProbak As Integer = 0
 
     Private Sub login_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -8,9 +8,9 @@ Public Class login
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
 
         If e.KeyCode = Keys.Enter Then
-            ' After three wrong passwords, a is 3, so the next Enter closes the form without
+            ' After three wrong passwords, hibasProbak is 3, so the next Enter closes the form without
             ' checking the text.
-            If a > 2 Then
+            If hibasProbak > 2 Then
                 Me.Close()
             Else
                 ' Equals, not =, so that a missing setting (Nothing) never matches an empty box.
@@ -21,7 +21,7 @@ Public Class login
                 Else
                     TextBox1.Text = ""
                     ' Only wrong tries are counted.
-                    a = a + 1
+                    hibasProbak = hibasProbak + 1
                 End If
             End If
 
